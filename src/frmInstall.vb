@@ -13,14 +13,17 @@ Public Class frmInstall
         ' The 1-degree angle runs the gradient nearly left to right across the whole panel.
         Dim LGBrush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.PanelHead.Width, Me.PanelHead.Height), FirstGradientColor, SecondGradientColor, 1.0F, False)
         e.Graphics.FillRectangle(LGBrush, New Rectangle(1, 0, Me.PanelHead.Width - 1, Me.PanelHead.Height - 1))
-        e.Dispose()
+        LGBrush.Dispose()
 
 
     End Sub
 
     Private Sub btnInstall_Click(sender As Object, e As System.EventArgs) Handles btnInstall.Click
-        ' Setup.exe must sit beside the launcher; if it is missing, Process.Start throws and
-        ' nothing here catches it.
-        Process.Start(AppPath & "\Setup.exe")
+        ' Setup.exe must sit beside the launcher; if it is missing, say so instead of crashing.
+        Try
+            Process.Start(AppPath & "\Setup.exe")
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show(ex.Message & ": " & AppPath & "\Setup.exe", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 End Class

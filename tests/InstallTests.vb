@@ -29,7 +29,22 @@ Public Class InstallTests
     End Sub
 
     <Fact>
-    Public Sub InstallHereThrowsWithoutSetup()
-        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() ClickInstall(NewFolder()))
+    Public Sub InstallHereReportsMissingSetup()
+        Dim caption As String = Nothing
+        Using closer As New Timer With {.Interval = 200}
+            ' Closes the message box that the click opens, which would otherwise wait for a user.
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms
+                                            If TypeOf open IsNot frmInstall Then
+                                                caption = open.Text
+                                                open.Close()
+                                                Exit For
+                                            End If
+                                        Next
+                                    End Sub
+            closer.Start()
+            ClickInstall(NewFolder())
+        End Using
+        Assert.NotNull(caption)
     End Sub
 End Class
